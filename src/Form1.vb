@@ -1,0 +1,20 @@
+Public Class Form1
+
+    Public Sub dt_set()
+    End Sub
+
+    Private Sub NumericUpDown3_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown3.ValueChanged
+        ' Axes(1) is the chart's Y axis, lower bound.
+        Chart1.ChartAreas(0).Axes(1).Minimum = NumericUpDown3.Value
+
+    End Sub
+
+    Private Sub NumericUpDown4_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown4.ValueChanged
+        ' Box starts at 100, the designer's Y maximum.
+        Chart1.ChartAreas(0).Axes(1).Maximum = NumericUpDown4.Value
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
