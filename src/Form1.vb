@@ -1,6 +1,8 @@
 Public Class Form1
 
     Public Sub dt_set()
+        Chart1.Series(0).Points.AddXY(Chart1.Series(0).Points.Count + 1, Form2.NumericUpDown1.Value)
+        Chart2.Series(0).Points.AddXY(Chart2.Series(0).Points.Count + 1, Form2.NumericUpDown2.Value)
     End Sub
 
     Private Sub NumericUpDown3_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown3.ValueChanged

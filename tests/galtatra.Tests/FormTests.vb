@@ -1,0 +1,23 @@
+Public Class FormTests
+
+    <Fact>
+    Public Sub RecordedReadingsLandOnBothCharts()
+        Dim forms = Global.galtatra.My.MyProject.Forms
+        forms.Form2.Show()
+        forms.Form2.NumericUpDown1.Value = 42
+        forms.Form2.NumericUpDown2.Value = 7
+        forms.Form2.Button1.PerformClick()
+        forms.Form2.NumericUpDown1.Value = 55
+        forms.Form2.NumericUpDown2.Value = 3
+        forms.Form2.Button1.PerformClick()
+
+        Assert.True(forms.Form1.Visible)
+        Dim frequency = forms.Form1.Chart1.Series(0).Points, level = forms.Form1.Chart2.Series(0).Points
+        Assert.Equal({1.0, 2.0, 3.0}, frequency.Select(Function(p) p.XValue))
+        Assert.Equal({10.0, 42.0, 55.0}, frequency.Select(Function(p) p.YValues(0)))
+        Assert.Equal({1.0, 2.0, 3.0}, level.Select(Function(p) p.XValue))
+        Assert.Equal({10.0, 7.0, 3.0}, level.Select(Function(p) p.YValues(0)))
+        forms.Form2.Close()
+    End Sub
+
+End Class
