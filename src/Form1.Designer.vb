@@ -121,14 +121,6 @@ Partial Class Form1
         Me.Label4.TabIndex = 13
         Me.Label4.Text = "時間"
         '
-        'NumericUpDown5
-        '
-        Me.NumericUpDown5.Location = New System.Drawing.Point(10, 289)
-        Me.NumericUpDown5.Name = "NumericUpDown5"
-        Me.NumericUpDown5.Size = New System.Drawing.Size(66, 19)
-        Me.NumericUpDown5.TabIndex = 9
-        Me.NumericUpDown5.Value = New Decimal(New Integer() {100, 0, 0, 0})
-        '
         'Chart2
         '
         ChartArea8.AxisX.Maximum = 10.0R
@@ -151,6 +143,14 @@ Partial Class Form1
         Me.Chart2.Size = New System.Drawing.Size(694, 235)
         Me.Chart2.TabIndex = 5
         Me.Chart2.Text = "Chart2"
+        '
+        'NumericUpDown5
+        '
+        Me.NumericUpDown5.Location = New System.Drawing.Point(10, 289)
+        Me.NumericUpDown5.Name = "NumericUpDown5"
+        Me.NumericUpDown5.Size = New System.Drawing.Size(66, 19)
+        Me.NumericUpDown5.TabIndex = 9
+        Me.NumericUpDown5.Value = New Decimal(New Integer() {100, 0, 0, 0})
         '
         'NumericUpDown4
         '

@@ -16,6 +16,14 @@ Public Class Form1
         Chart1.ChartAreas(0).Axes(1).Maximum = NumericUpDown4.Value
     End Sub
 
+    Private Sub NumericUpDown5_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown5.ValueChanged
+        Chart2.ChartAreas(0).Axes(1).Maximum = NumericUpDown5.Value
+    End Sub
+
+    Private Sub NumericUpDown6_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown6.ValueChanged
+        Chart2.ChartAreas(0).Axes(1).Minimum = NumericUpDown6.Value
+    End Sub
+
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub

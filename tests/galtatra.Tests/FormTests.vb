@@ -20,4 +20,16 @@ Public Class FormTests
         forms.Form2.Close()
     End Sub
 
+    <Fact>
+    Public Sub EachRangeBoxMovesItsOwnChartOnly()
+        Using charts As New Global.galtatra.Form1
+            Dim frequencyY = charts.Chart1.ChartAreas(0).Axes(1), levelY = charts.Chart2.ChartAreas(0).Axes(1)
+            charts.NumericUpDown3.Value = 20
+            charts.NumericUpDown4.Value = 80
+            Assert.Equal({20.0, 80.0, 0.0, 100.0}, {frequencyY.Minimum, frequencyY.Maximum, levelY.Minimum, levelY.Maximum})
+            charts.NumericUpDown6.Value = 10
+            charts.NumericUpDown5.Value = 50
+            Assert.Equal({20.0, 80.0, 10.0, 50.0}, {frequencyY.Minimum, frequencyY.Maximum, levelY.Minimum, levelY.Maximum})
+        End Using
+    End Sub
 End Class
