@@ -42,10 +42,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class DataPointCollection
         Inherits Collection(Of DataPoint)
 
-        Public Function AddXY(xValue As Double, yValue As Double) As Integer
+        Public Sub AddXY(xValue As Double, yValue As Double)
             Add(New DataPoint(xValue, yValue))
-            Return Count - 1
-        End Function
+        End Sub
     End Class
 
     Public Class Series
@@ -67,6 +66,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         ' Points and axis bounds change without telling the chart: repaint now and then.
         Private WithEvents RepaintTimer As New Timer With {.Interval = 200, .Enabled = True}
+        Private Shared ReadOnly RightAligned As New StringFormat With {.Alignment = StringAlignment.Far}
 
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
@@ -86,11 +86,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim plot As New Rectangle(70, 10, Width - 80, Height - 30)
-            Dim rightAligned As New StringFormat With {.Alignment = StringAlignment.Far}
             For Each area In ChartAreas
                 e.Graphics.DrawRectangle(Pens.Black, plot)
-                e.Graphics.DrawString(area.AxisY.Maximum.ToString(), Font, Brushes.Black, plot.Left - 2, plot.Top, rightAligned)
-                e.Graphics.DrawString(area.AxisY.Minimum.ToString(), Font, Brushes.Black, plot.Left - 2, plot.Bottom - Font.Height, rightAligned)
+                e.Graphics.DrawString(area.AxisY.Maximum.ToString(), Font, Brushes.Black, plot.Left - 2, plot.Top, RightAligned)
+                e.Graphics.DrawString(area.AxisY.Minimum.ToString(), Font, Brushes.Black, plot.Left - 2, plot.Bottom - Font.Height, RightAligned)
                 Dim xSpan = area.AxisX.Maximum - area.AxisX.Minimum, ySpan = area.AxisY.Maximum - area.AxisY.Minimum
                 If xSpan <= 0 OrElse ySpan <= 0 Then Continue For
                 e.Graphics.SetClip(plot)
