@@ -6,22 +6,21 @@ Public Class Form1
     End Sub
 
     Private Sub NumericUpDown3_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown3.ValueChanged
-        ' Axes(1) is the chart's Y axis, lower bound.
-        Chart1.ChartAreas(0).Axes(1).Minimum = NumericUpDown3.Value
+        Chart1.ChartAreas(0).AxisY.Minimum = NumericUpDown3.Value
 
     End Sub
 
     Private Sub NumericUpDown4_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown4.ValueChanged
         ' Box starts at 100, the designer's Y maximum.
-        Chart1.ChartAreas(0).Axes(1).Maximum = NumericUpDown4.Value
+        Chart1.ChartAreas(0).AxisY.Maximum = NumericUpDown4.Value
     End Sub
 
     Private Sub NumericUpDown5_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown5.ValueChanged
-        Chart2.ChartAreas(0).Axes(1).Maximum = NumericUpDown5.Value
+        Chart2.ChartAreas(0).AxisY.Maximum = NumericUpDown5.Value
     End Sub
 
     Private Sub NumericUpDown6_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown6.ValueChanged
-        Chart2.ChartAreas(0).Axes(1).Minimum = NumericUpDown6.Value
+        Chart2.ChartAreas(0).AxisY.Minimum = NumericUpDown6.Value
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -17,12 +17,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property Name As String
         Public ReadOnly Property AxisX As New Axis
         Public ReadOnly Property AxisY As New Axis
-
-        Public ReadOnly Property Axes As Axis()
-            Get
-                Return New Axis() {AxisX, AxisY}
-            End Get
-        End Property
     End Class
 
     Public Class Legend

@@ -23,7 +23,7 @@ Public Class FormTests
     <Fact>
     Public Sub EachRangeBoxMovesItsOwnChartOnly()
         Using charts As New Global.galtatra.Form1
-            Dim frequencyY = charts.Chart1.ChartAreas(0).Axes(1), levelY = charts.Chart2.ChartAreas(0).Axes(1)
+            Dim frequencyY = charts.Chart1.ChartAreas(0).AxisY, levelY = charts.Chart2.ChartAreas(0).AxisY
             charts.NumericUpDown3.Value = 20
             charts.NumericUpDown4.Value = 80
             Assert.Equal({20.0, 80.0, 0.0, 100.0}, {frequencyY.Minimum, frequencyY.Maximum, levelY.Minimum, levelY.Maximum})
